@@ -27,23 +27,23 @@ Public Class FormAboutTests
             ' The browser inherits this process's standard output: send it to a file while the link is clicked.
             Dim printed = Path.GetTempFileName()
             Dim stdout = dup(1)
-            Using file As New FileStream(printed, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
-                dup2(file.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+            Using stream As New FileStream(printed, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
+                dup2(stream.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
             End Using
             Try
                 Dim link = frm.LinkLabel1.Links(0)
                 Raise(frm.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link, MouseButtons.Right))
                 Thread.Sleep(1000)
-                Assert.Equal("", IO.File.ReadAllText(printed))
+                Assert.Equal("", File.ReadAllText(printed))
                 Raise(frm.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link, MouseButtons.Left))
                 For i = 1 To 50
-                    If IO.File.ReadAllText(printed) <> "" Then Exit For
+                    If File.ReadAllText(printed) <> "" Then Exit For
                     Thread.Sleep(100)
                 Next
-                Assert.Equal("http://www.author.example", IO.File.ReadAllText(printed).Trim())
+                Assert.Equal("http://www.author.example", File.ReadAllText(printed).Trim())
             Finally
                 dup2(stdout, 1)
-                IO.File.Delete(printed)
+                File.Delete(printed)
             End Try
         End Using
     End Sub
