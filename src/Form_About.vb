@@ -1,7 +1,7 @@
 Public Class Form_About
     Private Sub Form_About_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "关于"
-        lbl_APPVERSION.Text = "Google Hosts Updater  V" & Application.ProductVersion.ToString
+        lbl_APPVERSION.Text = "Google Hosts Updater  V" & Application.ProductVersion
     End Sub
 
     Private Sub btn_support_Click(sender As Object, e As EventArgs) Handles btn_support.Click
